@@ -564,7 +564,7 @@ Partial Public Class all_forms
 
             tillage_info.Refresh()
 
-            For Each I In sowing_clb.CheckedIndices
+            For Each I In New System.Collections.ArrayList(sowing_clb.CheckedIndices)
                 sowing_clb.SetItemChecked(I, False)
                 sowing_clb.SelectedIndex = -1
 
