@@ -177,6 +177,9 @@ Partial Public Class all_forms
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click    'restart button
         Application.Restart()
     End Sub
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click    'restart button
+        Application.Restart()
+    End Sub
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         vuelta()
     End Sub
