@@ -12,10 +12,9 @@ Module Rotation
     End Function
 
     ''' <summary>Makes a new empty folder the working folder, where the form writes its files.</summary>
-    Function NewWorkingFolder() As String
+    Sub NewWorkingFolder()
         Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
-        Return Environment.CurrentDirectory
-    End Function
+    End Sub
 
     Sub AddCrop(f As all_forms, index As Integer, yield_kg_ha As Integer)
         f.ComboBox1.SelectedIndex = index
