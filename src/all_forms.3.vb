@@ -96,9 +96,9 @@ Partial Public Class all_forms
             If spacing(ListBox4.SelectedIndex + 1) = 100 Then
                 spacing_s = "NR"
             Else
-                spacing_s = Str(spacing(ListBox4.SelectedIndex + 1))
+                spacing_s = CStr(spacing(ListBox4.SelectedIndex + 1))
             End If
-            tillage_info.Rows.Add(ListBox4.SelectedItem, uno, Str(depth(ListBox4.SelectedIndex + 1)), spacing_s) 'add the implement info to datagridview
+            tillage_info.Rows.Add(ListBox4.SelectedItem, uno, CStr(depth(ListBox4.SelectedIndex + 1)), spacing_s) 'add the implement info to datagridview
             ' Clearing lets the same implement be picked again for another row. It fires this
             ' handler again with index -1, which the guard above ignores.
             ListBox4.ClearSelected()                            'clear the selected indez
@@ -116,7 +116,7 @@ Partial Public Class all_forms
             Else
                 rate_herb = "NR"
             End If
-            op_info.Rows.Add(ListBox6.SelectedItem, uno, Str(width_op(num)), rate_herb)
+            op_info.Rows.Add(ListBox6.SelectedItem, uno, CStr(width_op(num)), rate_herb)
         End If
     End Sub
     Private Sub ListBox5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox5.SelectedIndexChanged
@@ -130,7 +130,7 @@ Partial Public Class all_forms
             Else
                 rate_herb = "NR"
             End If
-            op_info.Rows.Add(ListBox5.SelectedItem, uno, Str(width_op(num)), rate_herb)
+            op_info.Rows.Add(ListBox5.SelectedItem, uno, CStr(width_op(num)), rate_herb)
         End If
     End Sub
     Private Sub ListBox8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox8.SelectedIndexChanged
@@ -144,7 +144,7 @@ Partial Public Class all_forms
             Else
                 rate_herb = "NR"
             End If
-            op_info.Rows.Add(ListBox8.SelectedItem, uno, Str(width_op(ListBox8.SelectedIndex + 1)), rate_herb)
+            op_info.Rows.Add(ListBox8.SelectedItem, uno, CStr(width_op(ListBox8.SelectedIndex + 1)), rate_herb)
         End If
     End Sub
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click

@@ -389,7 +389,7 @@ Partial Public Class all_forms
                 End If
             Next
             ' New rows start with weight "1" and yield "0".
-            Crop_info.Rows.Add(ComboBox1.SelectedItem, rep_ini, yield_ini, Str(ge(j)), Str(prot(j)), Str(fat(j)), Str(ash(j)), Str(fres(j)), Str(seed_rate(j)))
+            Crop_info.Rows.Add(ComboBox1.SelectedItem, rep_ini, yield_ini, CStr(ge(j)), CStr(prot(j)), CStr(fat(j)), CStr(ash(j)), CStr(fres(j)), CStr(seed_rate(j)))
         End If
     End Sub
 

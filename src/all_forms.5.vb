@@ -92,7 +92,7 @@ Partial Public Class all_forms
         For i = 0 To 25
 
             Dim Parts() As String = data_parameters(i).Split(",")
-            f(i) = Parts(1)
+            f(i) = Val(Parts(1))
 
         Next
 

@@ -129,7 +129,7 @@ Partial Public Class all_forms
         ' Sowing tools sit in the tool arrays after the n_tools tillage tools, and the arrays
         ' start at 1. With n_tools = 12, list index 0 reads entry 13. Columns 2 and 3 are
         ' later read as W2 and dist_m.
-        If sowing_clb.SelectedItem <> "" Then tillage_info.Rows.Add(sowing_clb.SelectedItem, uno, Str(depth(n_tools + sowing_clb.SelectedIndex + 1)), Str(spacing(n_tools + sowing_clb.SelectedIndex + 1)))
+        If sowing_clb.SelectedItem <> "" Then tillage_info.Rows.Add(sowing_clb.SelectedItem, uno, CStr(depth(n_tools + sowing_clb.SelectedIndex + 1)), CStr(spacing(n_tools + sowing_clb.SelectedIndex + 1)))
     End Sub
 
     ''' <summary>

@@ -40,30 +40,38 @@ Public Class BalanceTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Next_on_tab_IV_fills_the_result_grids_and_writes_the_report()
-        Using f = Opened()
-            AddCrop(f, 0, 6000)
-            AddCrop(f, 9, 3000)
-            TabI(f)
-            ToMaterials(f)
-            ToResults(f, 4000, 2000)
-            Assert.Equal(4, f.TabControl1.SelectedIndex)
-            ' Irrigation: 0.00981 * 4000 m3 / (0.9 * 0.7) * (50 m + 1.2 * 10 m) + 2000 for drip + 5.4 * 4000
-            ' for brackish water. Fertilizer: 130 * 78.1 + 23 * 39.8 + 65 * 16.4. Seed: 180 * 15.7.
-            Assert.Equal({"Wheat", " 27462", " 12134", " 16", " 2826", " 168", " 1358", " 1140", " 16", " 0", " 3000"}, Cells(f.result_dgv, 0))
-            Assert.Equal({"Pea", " 14731", " 1084"}, Cells(f.result_dgv, 1).Take(3))
-            Assert.Equal({"Rotation average", " 21096", " 6609"}, Cells(f.result_dgv, 2).Take(3))
-            ' Outputs: 5280 kg DM * 18.4 MJ/kg and half of 6453 kg residue DM * 15 MJ/kg.
-            Assert.Equal({"Wheat", " 1620", " 16", " 130", " 150", " 97152", " 48400", " 50036", " 145552", " 2.9", " 8.3"}, Cells(f.result3_dgv, 0))
-            Assert.Equal({"Rotation average", " 37898", " 101500", " 2.7"}, Cells(f.result3_dgv, 2).Where(Function(c, i) i = 0 OrElse i >= 7).Take(4))
-            Dim report As String = File.ReadAllText("results.txt")
-            Assert.Contains("Wheat  Yield 6000 (kg/ha)", report)
-            Assert.Contains("Soil texture   Clay", report)
-            Assert.Contains("Energy input Total  50036 MJ/ha" & Environment.NewLine, report)
-            Assert.Contains("Rotation average", report)
-            Assert.Contains("Energy input Total  37898 MJ/ha/year", report)
-        End Using
+    <Theory>
+    <InlineData("")>
+    <InlineData("de-DE")>
+    Public Sub Next_on_tab_IV_fills_the_result_grids_and_writes_the_report(culture As String)
+        Dim before As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+        Try
+            Using f = Opened()
+                AddCrop(f, 0, 6000)
+                AddCrop(f, 9, 3000)
+                TabI(f)
+                ToMaterials(f)
+                ToResults(f, 4000, 2000)
+                Assert.Equal(4, f.TabControl1.SelectedIndex)
+                ' Irrigation: 0.00981 * 4000 m3 / (0.9 * 0.7) * (50 m + 1.2 * 10 m) + 2000 for drip + 5.4 * 4000
+                ' for brackish water. Fertilizer: 130 * 78.1 + 23 * 39.8 + 65 * 16.4. Seed: 180 * 15.7.
+                Assert.Equal({"Wheat", " 27462", " 12134", " 16", " 2826", " 168", " 1358", " 1140", " 16", " 0", " 3000"}, Cells(f.result_dgv, 0))
+                Assert.Equal({"Pea", " 14731", " 1084"}, Cells(f.result_dgv, 1).Take(3))
+                Assert.Equal({"Rotation average", " 21096", " 6609"}, Cells(f.result_dgv, 2).Take(3))
+                ' Outputs: 5280 kg DM * 18.4 MJ/kg and half of 6453 kg residue DM * 15 MJ/kg.
+                Assert.Equal({"Wheat", " 1620", " 16", " 130", " 150", " 97152", " 48400", " 50036", " 145552", " 2.9", " 8.3"}, Cells(f.result3_dgv, 0))
+                Assert.Equal({"Rotation average", " 37898", " 101500", " 2.7"}, Cells(f.result3_dgv, 2).Where(Function(c, i) i = 0 OrElse i >= 7).Take(4))
+                Dim report As String = File.ReadAllText("results.txt")
+                Assert.Contains("Wheat  Yield 6000 (kg/ha)", report)
+                Assert.Contains("Soil texture   Clay", report)
+                Assert.Contains("Energy input Total  50036 MJ/ha" & Environment.NewLine, report)
+                Assert.Contains("Rotation average", report)
+                Assert.Contains("Energy input Total  37898 MJ/ha/year", report)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
     End Sub
 
     <Theory>

@@ -9,9 +9,9 @@ Public Class OperationTests
             f.ListBox4.SelectedIndex = 1
             f.sowing_clb.SelectedIndex = 5
             ' A spacing of 100 (the moldboard plow's) shows as NR.
-            Assert.Equal({"Moldboard plow", "1", " 20", "NR"}, Cells(f.tillage_info, 0))
-            Assert.Equal({"Chisel plow", "1", " 20", " 30"}, Cells(f.tillage_info, 1))
-            Assert.Equal({"Grain drill w/press wheels", "1", " 4", " 18"}, Cells(f.tillage_info, 2))
+            Assert.Equal({"Moldboard plow", "1", "20", "NR"}, Cells(f.tillage_info, 0))
+            Assert.Equal({"Chisel plow", "1", "20", "30"}, Cells(f.tillage_info, 1))
+            Assert.Equal({"Grain drill w/press wheels", "1", "4", "18"}, Cells(f.tillage_info, 2))
             f.Button21.PerformClick()
             Assert.Equal(3, f.tillage_info.RowCount)
             Assert.Equal("Chisel plow", f.tillage_info.Item(0, 1).Value)
@@ -62,9 +62,9 @@ Public Class OperationTests
             f.ListBox5.SelectedIndex = 1
             f.ListBox5.SelectedIndex = 2
             f.Button22.PerformClick()
-            Assert.Equal({"Combine, small grains", "1", " 5", "NR"}, Cells(f.op_info, 0))
-            Assert.Equal({"Anhydrous ammonia applicator", "1", " 6", "NR"}, Cells(f.op_info, 1))
-            Assert.Equal({"Boom sprayer, trailed", "1", " 18", "NR"}, Cells(f.op_info, 2))
+            Assert.Equal({"Combine, small grains", "1", "5", "NR"}, Cells(f.op_info, 0))
+            Assert.Equal({"Anhydrous ammonia applicator", "1", "6", "NR"}, Cells(f.op_info, 1))
+            Assert.Equal({"Boom sprayer, trailed", "1", "18", "NR"}, Cells(f.op_info, 2))
             Assert.Equal(4, f.op_info.RowCount)
             f.transport_input_amount_nad.Value = 2
             f.transport_input_distance_nad.Value = 50

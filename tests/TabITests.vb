@@ -6,7 +6,7 @@ Public Class TabITests
             f.ComboBox1.SelectedIndex = 0
             f.Button1.PerformClick()
             Assert.Equal("Wheat", Assert.Single(f.ListBox2.Items))
-            Assert.Equal({"Wheat", "1", "0", " 18.4", " 13", " 1.9", " 1.9", " 50", " 180", Nothing}, Cells(f.Crop_info, 0))
+            Assert.Equal({"Wheat", "1", "0", "18.4", "13", "1.9", "1.9", "50", "180", Nothing}, Cells(f.Crop_info, 0))
             Assert.Equal("Cereal", f.type_cropb(1))
         End Using
     End Sub
