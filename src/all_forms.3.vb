@@ -165,8 +165,7 @@ Partial Public Class all_forms
     End Sub
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         ' This adds amount times distance to the running total. For example, 5 × 20 adds 100. The
-        ' total keeps growing over repeated clicks, and setting Value past the control's Maximum
-        ' throws ArgumentOutOfRangeException.
+        ' total keeps growing over repeated clicks, and the control's Maximum is the largest Decimal.
         transport_input_nad.Value += (transport_input_amount_nad.Value * transport_input_distance_nad.Value)
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click      'restart button

@@ -1140,7 +1140,7 @@ Partial Class all_forms
         '
         Me.transport_input_nad.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.transport_input_nad.Location = New System.Drawing.Point(998, 501)
-        Me.transport_input_nad.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
+        Me.transport_input_nad.Maximum = New Decimal(New Integer() {-1, -1, -1, 0})
         Me.transport_input_nad.Name = "transport_input_nad"
         Me.transport_input_nad.Size = New System.Drawing.Size(55, 22)
         Me.transport_input_nad.TabIndex = 93

@@ -72,6 +72,10 @@ Public Class OperationTests
             f.transport_input_amount_nad.Value = 1.5D
             f.Button20.PerformClick()
             Assert.Equal(175D, f.transport_input_nad.Value)
+            f.transport_input_amount_nad.Value = 10000
+            f.transport_input_distance_nad.Value = 10000
+            f.Button20.PerformClick()
+            Assert.Equal(100000175D, f.transport_input_nad.Value)
         End Using
     End Sub
 
