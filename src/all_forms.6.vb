@@ -46,7 +46,7 @@ Partial Public Class all_forms
             stdr = (7 - i_soil_type + 1) / 2
             k = Int(stdr)
             regime_rel_rural = f_till(i_tool, k)
-            draft(i_crop, i) = (W2 * regime_rel_rural * (xa + xb * v + xc * v ^ 2)) / dist_m / ddisturb * ratio_e_fuel_e_used / 0.83
+            draft(i_crop, i) = (W2 * regime_rel_rural * (xa + xb * v + xc * v ^ 2)) / dist_m / ddisturb * ratio_e_fuel_e_used / 0.83 * R1
             fl = (W2 * regime_rel_rural * (xa + xb * v + xc * v ^ 2)) / dist_m
             w = width_t(i_tool)
             ' Example: w = 3 and v = 6 give MFC = 1.8. If the width or speed is zero, MFC is
@@ -54,8 +54,8 @@ Partial Public Class all_forms
             MFC = w * v / 10
             mass_implement = mass(i_tool)
             life_implement = life(i_tool)
-            ' Only this indirect term is multiplied by the pass count R1. The draft term added
-            ' with it is not.
+            ' The pass count R1 multiplies this indirect term, as it does the draft term added
+            ' with it.
             e_per_ha_ind = (mass_tractor * REM_tractor / life_tractor / MFC + mass_implement * REM_implement / life_implement / MFC) * R1
 
             labor_time(i_crop) = labor_time(i_crop) + (1 / MFC)

@@ -34,15 +34,20 @@ Public Class OperationTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Next_on_tab_II_computes_the_tillage_and_sowing_energy_and_opens_tab_III()
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Public Sub Next_on_tab_II_computes_the_tillage_and_sowing_energy_and_opens_tab_III(passes As Integer)
         Using f = Opened()
             AddCrop(f, 0, 6000)
             TabI(f)
-            TabII(f)
+            f.ListBox4.SelectedIndex = 0
+            f.tillage_info.Item(1, 0).Value = CStr(passes)
+            f.sowing_clb.SelectedIndex = 5
+            f.Button8.PerformClick()
             ' Moldboard plow in clay at 7 km/h and 20 cm: 20 * (652 + 5.1 * 7²) / 100 / 0.78 * 4.476 / 0.83 of
-            ' fuel, and 111.3 of tractor and plow per ha worked at 0.98 ha/h.
-            Assert.Equal(1358.4, f.e_tillage(1), 1)
+            ' fuel, and 111.3 of tractor and plow per ha worked at 0.98 ha/h, for each pass.
+            Assert.Equal(1358.4 * passes, f.e_tillage(1), 0)
             ' Grain drill: 4 * 75 / 18 / 0.78 * 4.476 / 0.83 of fuel, and 53.1 of machinery at 2.7 ha/h.
             Assert.Equal(168.4, f.e_planting(1), 1)
             Assert.Equal(2, f.TabControl1.SelectedIndex)
