@@ -465,6 +465,8 @@ Partial Public Class all_forms
             ' comparison.
             If burn_cell.Value IsNot Nothing AndAlso burn_cell.Value = True Then
                 burning(i) = 1
+            Else
+                burning(i) = 0
             End If
         Next
         ' control() runs only after every per-crop array above is filled.

@@ -49,6 +49,10 @@ Public Class TabITests
             Assert.Equal(1, f.TabControl1.SelectedIndex)
             Assert.Equal("Wheat", f.Label9.Text)
             Assert.Equal(11, f.ListBox4.Items.Count)
+            f.TabControl1.SelectedIndex = 0
+            f.Crop_info.Item(9, 1).Value = False
+            f.Button2.PerformClick()
+            Assert.Equal(0, f.burning(2))
         End Using
     End Sub
 
