@@ -106,7 +106,7 @@ Partial Public Class all_forms
             ' xf scales only the tractor share. n_rep multiplies the fuel, the draft and this
             ' term.
             e_per_ha_ind = (xf * mass_tractor * REM_tractor / life_tractor / MFC + mass_implement * REM_implement / life_implement / MFC) * n_rep
-            e_other_op(i_crop, i) = fuel_rotary
+            e_other_op(i_cropb, i) = fuel_rotary
             ' Operation types other than these three add only to labor time.
             If op_type_op(j_imp) = "fertilizer" Then e_fertilizer_ap(i_cropb) = e_fertilizer_ap(i_cropb) + fuel_rotary + e_per_ha_ind
             If op_type_op(j_imp) = "pesticide" Then e_pesticide_ap(i_cropb) = e_pesticide_ap(i_cropb) + fuel_rotary + e_per_ha_ind
