@@ -58,7 +58,7 @@ Partial Public Class all_forms
             ' with it.
             e_per_ha_ind = (mass_tractor * REM_tractor / life_tractor / MFC + mass_implement * REM_implement / life_implement / MFC) * R1
 
-            labor_time(i_crop) = labor_time(i_crop) + (1 / MFC)
+            labor_time(i_crop) = labor_time(i_crop) + (1 / MFC) * R1
             vv = op_type(i_tool)
             ' Any op_type other than "sowing" is counted as tillage.
             If op_type(i_tool) = "sowing" Then
@@ -111,7 +111,7 @@ Partial Public Class all_forms
             If op_type_op(j_imp) = "fertilizer" Then e_fertilizer_ap(i_cropb) = e_fertilizer_ap(i_cropb) + fuel_rotary + e_per_ha_ind
             If op_type_op(j_imp) = "pesticide" Then e_pesticide_ap(i_cropb) = e_pesticide_ap(i_cropb) + fuel_rotary + e_per_ha_ind
             If op_type_op(j_imp) = "harvest" Then e_harvest(i_cropb) = e_harvest(i_cropb) + fuel_rotary + e_per_ha_ind
-            labor_time(i_cropb) = labor_time(i_cropb) + theoric_field_capacity
+            labor_time(i_cropb) = labor_time(i_cropb) + theoric_field_capacity * n_rep
         Next
     End Sub
 

@@ -57,6 +57,22 @@ Public Class OperationTests
     End Sub
 
     <Fact>
+    Public Sub Labor_time_counts_each_pass_of_a_tillage_tool_and_each_repeat_of_an_operation()
+        Using f = Opened()
+            AddCrop(f, 0, 6000)
+            TabI(f)
+            f.ListBox4.SelectedIndex = 0
+            f.tillage_info.Item(1, 0).Value = "2"
+            f.Button8.PerformClick()
+            f.ListBox8.SelectedIndex = 0
+            f.op_info.Item(1, 0).Value = "3"
+            f.Button13.PerformClick()
+            ' Two passes of the plow at 0.98 ha/h and three of the combine at 0.4 h/ha.
+            Assert.Equal(2 / 0.98 + 3 * 0.4, f.labor_time(1), 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Tab_III_adds_operations_deletes_the_last_and_sums_the_transport_of_inputs()
         Using f = Opened()
             AddCrop(f, 0, 6000)
