@@ -11,22 +11,17 @@ Partial Public Class all_forms
         Dim e_output_pivot, eff_motor As Single
         Dim cw As Single
         Dim eff_pump, pump_depth As Single
-        Dim i_crop, n_rot, i_per As Integer
+        Dim i_crop, n_rot As Integer
         Dim sum_plant_dens_bur As Integer
         Dim e_input(20) As Single
-        Dim el_et(20) As Single
         Dim r_field(20) As Single
         Dim repl_temp As Single
-        Dim area_ton_temp As Single
-        Dim e_field_temp As Single
-        Dim year_plant_temp As Integer
         Dim row() As String
         Dim rowa() As String
         Dim name_average As String = vs(89)
 
         ' The average uses index n_rotation + 1, so the local arrays declared with bound 20 hold
         ' at most 19 crops.
-        year_plant_temp = n_rotation
         pump_depth = pump_depth_nad.Value
         eff_pump = Eff_pump_nad.Value / 100
         ' These factors are set only when irrigation is checked. Otherwise they stay zero, and
@@ -68,7 +63,7 @@ Partial Public Class all_forms
         sum_plant_dens_bur = 0
         ' Button1_Click starts column 1 at "1" for every added crop, so by default the average is
         ' a plain mean.
-        For i_crop = 1 To year_plant_temp
+        For i_crop = 1 To n_rotation
             n_rot = Crop_info.Item(1, i_crop - 1).Value
             sum_plant_dens_bur = sum_plant_dens_bur + n_rot
         Next
@@ -98,12 +93,11 @@ Partial Public Class all_forms
             For i_crop = 1 To n_rotation
 
                 n_rot = Crop_info.Item(1, i_crop - 1).Value
-                i_per = i_crop
 
                 ' Cell values go through ToString and an implicit numeric conversion. An empty or
                 ' non-numeric cell raises InvalidCastException and stops the run, leaving
                 ' results.txt partly written.
-                r_field(i_crop) = materials_dgv.Item(5, (i_per - 1)).Value.ToString
+                r_field(i_crop) = materials_dgv.Item(5, (i_crop - 1)).Value.ToString
                 If irrig_cb.Checked = True Then
                     E_ind_var_irrig = cw * r_field(i_crop)
                     ' Example: a water value of 5000, motor and pump efficiencies of 0.9 and 0.7,
@@ -114,21 +108,20 @@ Partial Public Class all_forms
                     e_input(i_crop) = 0
                 End If
 
-                y(i_crop) = materials_dgv.Item(1, (i_per - 1)).Value.ToString
-                n_applied = materials_dgv.Item(2, (i_per - 1)).Value.ToString
-                p_applied = materials_dgv.Item(3, (i_per - 1)).Value.ToString
-                k_applied = materials_dgv.Item(4, (i_per - 1)).Value.ToString
+                y(i_crop) = materials_dgv.Item(1, (i_crop - 1)).Value.ToString
+                n_applied = materials_dgv.Item(2, (i_crop - 1)).Value.ToString
+                p_applied = materials_dgv.Item(3, (i_crop - 1)).Value.ToString
+                k_applied = materials_dgv.Item(4, (i_crop - 1)).Value.ToString
                 e_fertilizer(i_crop) = n_applied * c_n + p_applied * c_p + k_applied * c_k
-                e_pesticide(i_crop) = materials_dgv.Item(6, (i_per - 1)).Value.ToString * c_pesticide
-                e_seed(i_crop) = materials_dgv.Item(7, (i_per - 1)).Value.ToString * materials_dgv.Item(8, (i_per - 1)).Value.ToString
-                e_transport_input(i_crop) = materials_dgv.Item(11, (i_per - 1)).Value.ToString * c_e_transport_road
+                e_pesticide(i_crop) = materials_dgv.Item(6, (i_crop - 1)).Value.ToString * c_pesticide
+                e_seed(i_crop) = materials_dgv.Item(7, (i_crop - 1)).Value.ToString * materials_dgv.Item(8, (i_crop - 1)).Value.ToString
+                e_transport_input(i_crop) = materials_dgv.Item(11, (i_crop - 1)).Value.ToString * c_e_transport_road
 
-                e_field_temp = materials_dgv.Item(9, (i_per - 1)).Value.ToString * materials_dgv.Item(10, (i_per - 1)).Value.ToString
-                e_labor(i_crop) = e_field_temp
+                e_labor(i_crop) = materials_dgv.Item(9, (i_crop - 1)).Value.ToString * materials_dgv.Item(10, (i_crop - 1)).Value.ToString
                 e_other(i_crop) = 0
                 ' Example: 40 hours in column 9 and no additional labor give 40/8*2 = 10 times
                 ' c_e_person*distance_labor.
-                e_transport_labor(i_crop) = (additional_labor(i_crop) + materials_dgv.Item(9, (i_per - 1)).Value.ToString) / 8 * 2 * c_e_person * distance_labor(i_crop)
+                e_transport_labor(i_crop) = (additional_labor(i_crop) + materials_dgv.Item(9, (i_crop - 1)).Value.ToString) / 8 * 2 * c_e_person * distance_labor(i_crop)
 
                 row = {name_cropb(i_crop),
                        Str(Round(e_input(i_crop))),
@@ -152,7 +145,6 @@ Partial Public Class all_forms
                 e_efficiency = e_output_tot(i_crop) / e_input_tot(i_crop)
                 ' Input energy per unit of yield, which needs a nonzero y.
                 repl_temp = e_input_tot(i_crop) / y(i_crop)
-                area_ton_temp = e_input_tot(i_crop) / (y(i_crop) * dmhb(i_crop) / 100)
 
                 row = {name_cropb(i_crop),
                        Str(Round(e_transport(i_crop))),
@@ -205,37 +197,36 @@ Partial Public Class all_forms
                 writer.WriteLine("")
                 writer.WriteLine("")
 
-                ' Slot year_plant_temp + 1 collects the rotation average. Each crop is weighted by
+                ' Slot n_rotation + 1 collects the rotation average. Each crop is weighted by
                 ' its Crop_info column 1 value divided by the sum of those values. Example:
                 ' weights 1 and 3 with fertilizer energy 4000 and 8000 give 4000*1/4 + 8000*3/4 =
                 ' 7000.
-                e_fertilizer(year_plant_temp + 1) = e_fertilizer(year_plant_temp + 1) + e_fertilizer(i_crop) * n_rot / sum_plant_dens_bur
-                e_pesticide(year_plant_temp + 1) = e_pesticide(year_plant_temp + 1) + e_pesticide(i_crop) * n_rot / sum_plant_dens_bur
-                e_input(year_plant_temp + 1) = e_input(year_plant_temp + 1) + e_input(i_crop) * n_rot / sum_plant_dens_bur
-                e_fertilizer_ap(year_plant_temp + 1) = e_fertilizer_ap(year_plant_temp + 1) + e_fertilizer_ap(i_crop) * n_rot / sum_plant_dens_bur
-                e_planting(year_plant_temp + 1) = e_planting(year_plant_temp + 1) + e_planting(i_crop) * n_rot / sum_plant_dens_bur
-                e_tillage(year_plant_temp + 1) = e_tillage(year_plant_temp + 1) + e_tillage(i_crop) * n_rot / sum_plant_dens_bur
-                e_harvest(year_plant_temp + 1) = e_harvest(year_plant_temp + 1) + e_harvest(i_crop) * n_rot / sum_plant_dens_bur
-                e_pesticide_ap(year_plant_temp + 1) = e_pesticide_ap(year_plant_temp + 1) + e_pesticide_ap(i_crop) * n_rot / sum_plant_dens_bur
-                e_drying(year_plant_temp + 1) = e_drying(year_plant_temp + 1) + e_drying(i_crop) * n_rot / sum_plant_dens_bur
-                e_transport(year_plant_temp + 1) = e_transport(year_plant_temp + 1) + e_transport(i_crop) * n_rot / sum_plant_dens_bur
-                e_transport_labor(year_plant_temp + 1) = e_transport_labor(year_plant_temp + 1) + e_transport_labor(i_crop) * n_rot / sum_plant_dens_bur
-                e_transport_input(year_plant_temp + 1) = e_transport_input(year_plant_temp + 1) + e_transport_input(i_crop) * n_rot / sum_plant_dens_bur
-                e_export_yield(year_plant_temp + 1) = e_export_yield(year_plant_temp + 1) + e_export_yield(i_crop) * n_rot / sum_plant_dens_bur
-                e_export_res(year_plant_temp + 1) = e_export_res(year_plant_temp + 1) + e_export_res(i_crop) * n_rot / sum_plant_dens_bur
-                e_output_tot(year_plant_temp + 1) = e_output_tot(year_plant_temp + 1) + e_output_tot(i_crop) * n_rot / sum_plant_dens_bur
+                e_fertilizer(n_rotation + 1) = e_fertilizer(n_rotation + 1) + e_fertilizer(i_crop) * n_rot / sum_plant_dens_bur
+                e_pesticide(n_rotation + 1) = e_pesticide(n_rotation + 1) + e_pesticide(i_crop) * n_rot / sum_plant_dens_bur
+                e_input(n_rotation + 1) = e_input(n_rotation + 1) + e_input(i_crop) * n_rot / sum_plant_dens_bur
+                e_fertilizer_ap(n_rotation + 1) = e_fertilizer_ap(n_rotation + 1) + e_fertilizer_ap(i_crop) * n_rot / sum_plant_dens_bur
+                e_planting(n_rotation + 1) = e_planting(n_rotation + 1) + e_planting(i_crop) * n_rot / sum_plant_dens_bur
+                e_tillage(n_rotation + 1) = e_tillage(n_rotation + 1) + e_tillage(i_crop) * n_rot / sum_plant_dens_bur
+                e_harvest(n_rotation + 1) = e_harvest(n_rotation + 1) + e_harvest(i_crop) * n_rot / sum_plant_dens_bur
+                e_pesticide_ap(n_rotation + 1) = e_pesticide_ap(n_rotation + 1) + e_pesticide_ap(i_crop) * n_rot / sum_plant_dens_bur
+                e_drying(n_rotation + 1) = e_drying(n_rotation + 1) + e_drying(i_crop) * n_rot / sum_plant_dens_bur
+                e_transport(n_rotation + 1) = e_transport(n_rotation + 1) + e_transport(i_crop) * n_rot / sum_plant_dens_bur
+                e_transport_labor(n_rotation + 1) = e_transport_labor(n_rotation + 1) + e_transport_labor(i_crop) * n_rot / sum_plant_dens_bur
+                e_transport_input(n_rotation + 1) = e_transport_input(n_rotation + 1) + e_transport_input(i_crop) * n_rot / sum_plant_dens_bur
+                e_export_yield(n_rotation + 1) = e_export_yield(n_rotation + 1) + e_export_yield(i_crop) * n_rot / sum_plant_dens_bur
+                e_export_res(n_rotation + 1) = e_export_res(n_rotation + 1) + e_export_res(i_crop) * n_rot / sum_plant_dens_bur
+                e_output_tot(n_rotation + 1) = e_output_tot(n_rotation + 1) + e_output_tot(i_crop) * n_rot / sum_plant_dens_bur
 
-                e_input_tot(year_plant_temp + 1) = e_input_tot(year_plant_temp + 1) + e_input_tot(i_crop) * n_rot / sum_plant_dens_bur
-                e_labor(year_plant_temp + 1) = e_labor(year_plant_temp + 1) + e_labor(i_crop) * n_rot / sum_plant_dens_bur
-                e_seed(year_plant_temp + 1) = e_seed(year_plant_temp + 1) + e_seed(i_crop) * n_rot / sum_plant_dens_bur
+                e_input_tot(n_rotation + 1) = e_input_tot(n_rotation + 1) + e_input_tot(i_crop) * n_rot / sum_plant_dens_bur
+                e_labor(n_rotation + 1) = e_labor(n_rotation + 1) + e_labor(i_crop) * n_rot / sum_plant_dens_bur
+                e_seed(n_rotation + 1) = e_seed(n_rotation + 1) + e_seed(i_crop) * n_rot / sum_plant_dens_bur
 
             Next
             With Me
-                i_crop = year_plant_temp + 1
+                i_crop = n_rotation + 1
                 ' The average efficiency is the ratio of the averaged totals, not the mean of the
                 ' per-crop ratios, so it can differ from averaging the efficiency column.
                 e_efficiency = e_output_tot(i_crop) / e_input_tot(i_crop)
-                el_et(i_crop) = e_efficiency
                 rowa = {name_average,
                        Str(Round(e_input(i_crop))),
                        Str(Round(e_fertilizer(i_crop))),
@@ -336,8 +327,6 @@ Partial Public Class all_forms
     End Sub
 
     Private Sub Crop_info_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles Crop_info.CellContentClick
-        Dim row_index As Integer = e.RowIndex
-        Dim col_index As Integer = e.ColumnIndex
     End Sub
 
     Private Sub irrig_type_num_SelectedIndexChanged(sender As Object, e As EventArgs) Handles irrig_type_num.SelectedIndexChanged

@@ -310,13 +310,6 @@ Partial Public Class all_forms
 
         Next
 
-        For i = 1 To tillage_names.Length - 1
-
-            k = i
-
-
-        Next
-
         'sowing
         Dim sowing_data() As String = My.Resources.sowing.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
         Dim sow_names() As String = My.Resources.sowing_names.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
@@ -346,13 +339,6 @@ Partial Public Class all_forms
             life(k) = Val(Parts(13))
             width_t(k) = Val(Parts(14))
             op_type(k) = Trim(Parts(15))
-
-        Next
-
-        For i = 1 To sow_names.Length - 1
-
-            k = i + n_tools
-
 
         Next
 
@@ -504,16 +490,12 @@ Partial Public Class all_forms
             Dim n_fertb As String
             Dim p_fertb As String
             Dim k_fertb As String
-            Dim harvest As String
-            Dim total_dry_matter As Single
-            Dim value_tot As Single
             Dim time_eff As Single
 
             ' Holds yb(i) rounded to a whole number. Math.Round rounds halves to even: 2.5 gives
             ' 2, 3.5 gives 4.
             n_fert = Str(Math.Round(yb(i)))
             n_fertb = Str(Math.Round(n_export(i)))
-            harvest = name_cropb(i)
 
             ' This is an exact, case-sensitive match on the type text. For these two types the N
             ' column shows 0, while n_export keeps its value.
@@ -523,16 +505,12 @@ Partial Public Class all_forms
 
             p_fertb = Str(Math.Round(p_export(i)))
             k_fertb = Str(Math.Round(k_export(i)))
-            total_dry_matter = geb(i) * dmhb(i) / 100
 
             ' Example: 7.4 h of labor plus 2.5 h additional gives 9.9, shown as 10.
             time_eff = Math.Round(labor_time(i) + additional_labor(i))
-            value_tot = seed(i)
 
             'add data to datagridview
-            Dim row As String() = New String() {name_cropb(i), n_fert, n_fertb, p_fertb, k_fertb, cero, cero, value_tot, e_seed_matb(i), time_eff, e_labor_hour, Math.Round(transport_in(i))}
-
-            Dim s As String = transport_input_nad.Value
+            Dim row As String() = New String() {name_cropb(i), n_fert, n_fertb, p_fertb, k_fertb, cero, cero, seed(i), e_seed_matb(i), time_eff, e_labor_hour, Math.Round(transport_in(i))}
 
             materials_dgv.Rows.Add(row)
             ' These inputs are cleared on every pass. The rows use the values vuelta already
@@ -663,9 +641,6 @@ Partial Public Class all_forms
 
 
         'e_transport
-        Dim distance_sea As Single
-
-        distance_sea = distance_sea_nad.Value
         ' Distance times coefficient times yb/1000. For example, 200 km at yb 4000 gives 800 ×
         ' c_e_transport_sea.
         e_transport_sea(i_cropb) = (distance_sea_nad.Value) * c_e_transport_sea * yb(i_cropb) / 1000
@@ -677,11 +652,11 @@ Partial Public Class all_forms
         e_transport(i_cropb) = distance_nad.Value * c_e_transport_road * yb(i_cropb) / 1000 + e_transport_sea(i_cropb) + e_transport_train(i_cropb)
 
         ' These are stored now because control2 and materials reset the inputs to 0.
-        additional_labor(i_cropb) = additional_labor_nad.Value.ToString
+        additional_labor(i_cropb) = additional_labor_nad.Value
 
-        distance_labor(i_cropb) = distance_labor_nad.Value.ToString
+        distance_labor(i_cropb) = distance_labor_nad.Value
 
-        transport_in(i_cropb) = transport_input_nad.Value.ToString
+        transport_in(i_cropb) = transport_input_nad.Value
 
         'control
         If i_cropb < n_rotation Then

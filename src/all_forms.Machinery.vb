@@ -13,8 +13,7 @@ Partial Public Class all_forms
         Dim i_tool, k, R1 As Integer
         Dim stdr As Double
         Dim W2, v, xa, xb, xc, ddisturb As Single
-        Dim regime_rel_rural, dist_m, fl As Single
-        Dim vv As String
+        Dim regime_rel_rural, dist_m As Single
         ' Grid row i - 1 is stored under index i, and the last grid row is never read.
         For i = 1 To (tillage_info.Rows.Count - 1)
             ' If no name matches, i_tool keeps the previous row's value, or 0 on the first
@@ -47,7 +46,6 @@ Partial Public Class all_forms
             k = Int(stdr)
             regime_rel_rural = f_till(i_tool, k)
             draft(i_crop, i) = (W2 * regime_rel_rural * (xa + xb * v + xc * v ^ 2)) / dist_m / ddisturb * ratio_e_fuel_e_used / 0.83 * R1
-            fl = (W2 * regime_rel_rural * (xa + xb * v + xc * v ^ 2)) / dist_m
             w = width_t(i_tool)
             ' Example: w = 3 and v = 6 give MFC = 1.8. If the width or speed is zero, MFC is
             ' 0, and the Single divisions by MFC give infinity.
@@ -59,7 +57,6 @@ Partial Public Class all_forms
             e_per_ha_ind = (mass_tractor * REM_tractor / life_tractor / MFC + mass_implement * REM_implement / life_implement / MFC) * R1
 
             labor_time(i_crop) = labor_time(i_crop) + (1 / MFC) * R1
-            vv = op_type(i_tool)
             ' Any op_type other than "sowing" is counted as tillage.
             If op_type(i_tool) = "sowing" Then
                 e_planting(i_crop) = e_planting(i_crop) + draft(i_crop, i) + e_per_ha_ind
