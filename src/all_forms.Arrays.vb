@@ -31,9 +31,10 @@ Partial Public Class all_forms
     Public n_hb(200), p_hb(200), k_hb(200), n_rb(200), p_rb(200), k_rb(200), n_fixb(200) As Single
     Public labor_time(30) As Single 'function for calculating labor requirement based on time (sec*ha) (sec/ha)
     ''' <summary>
-    ''' Holds four factors at indices 0 to 3, in the order sand, loam, silt, clay.
+    ''' Tractive efficiency of the chosen traction at indices 1 to 3, one per soil condition, which
+    ''' calculate_draft picks by the tool's disturbed value.
     ''' </summary>
-    Public txe(3) As Single 'Light texture factors for sand,loam,silt,clay
+    Public txe(3) As Single
     ''' <summary>
     ''' Holds seven entries, indices 0 to 6.
     ''' </summary>

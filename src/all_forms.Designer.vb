@@ -98,8 +98,8 @@ Partial Class all_forms
         Me.fres_ci = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.seed_dgv = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Check_burn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
-        Me.irrig_type_num = New System.Windows.Forms.CheckedListBox()
-        Me.depth_nad = New System.Windows.Forms.Label()
+        Me.irrig_type_clb = New System.Windows.Forms.CheckedListBox()
+        Me.pump_depth_label = New System.Windows.Forms.Label()
         Me.pump_depth_nad = New System.Windows.Forms.NumericUpDown()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -417,8 +417,8 @@ Partial Class all_forms
         Me.TabPage1.Controls.Add(Me.ListBox2)
         Me.TabPage1.Controls.Add(Me.irrig_cb)
         Me.TabPage1.Controls.Add(Me.Crop_info)
-        Me.TabPage1.Controls.Add(Me.irrig_type_num)
-        Me.TabPage1.Controls.Add(Me.depth_nad)
+        Me.TabPage1.Controls.Add(Me.irrig_type_clb)
+        Me.TabPage1.Controls.Add(Me.pump_depth_label)
         Me.TabPage1.Controls.Add(Me.pump_depth_nad)
         Me.TabPage1.Controls.Add(Me.Button2)
         Me.TabPage1.Controls.Add(Me.Label1)
@@ -729,26 +729,26 @@ Partial Class all_forms
         Me.Check_burn.Name = "Check_burn"
         Me.Check_burn.Width = 50
         '
-        'irrig_type_num
+        'irrig_type_clb
         '
-        Me.irrig_type_num.CheckOnClick = True
-        Me.irrig_type_num.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.irrig_type_num.FormattingEnabled = True
-        Me.irrig_type_num.Items.AddRange(New Object() {"Drip", "Sprinkler", "Pivot", "Surface"})
-        Me.irrig_type_num.Location = New System.Drawing.Point(193, 365)
-        Me.irrig_type_num.Name = "irrig_type_num"
-        Me.irrig_type_num.Size = New System.Drawing.Size(116, 72)
-        Me.irrig_type_num.TabIndex = 37
+        Me.irrig_type_clb.CheckOnClick = True
+        Me.irrig_type_clb.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.irrig_type_clb.FormattingEnabled = True
+        Me.irrig_type_clb.Items.AddRange(New Object() {"Drip", "Sprinkler", "Pivot", "Surface"})
+        Me.irrig_type_clb.Location = New System.Drawing.Point(193, 365)
+        Me.irrig_type_clb.Name = "irrig_type_clb"
+        Me.irrig_type_clb.Size = New System.Drawing.Size(116, 72)
+        Me.irrig_type_clb.TabIndex = 37
         '
-        'depth_nad
+        'pump_depth_label
         '
-        Me.depth_nad.AutoSize = True
-        Me.depth_nad.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.depth_nad.Location = New System.Drawing.Point(511, 431)
-        Me.depth_nad.Name = "depth_nad"
-        Me.depth_nad.Size = New System.Drawing.Size(120, 16)
-        Me.depth_nad.TabIndex = 36
-        Me.depth_nad.Text = "Pumping depth (m)"
+        Me.pump_depth_label.AutoSize = True
+        Me.pump_depth_label.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.pump_depth_label.Location = New System.Drawing.Point(511, 431)
+        Me.pump_depth_label.Name = "pump_depth_label"
+        Me.pump_depth_label.Size = New System.Drawing.Size(120, 16)
+        Me.pump_depth_label.TabIndex = 36
+        Me.pump_depth_label.Text = "Pumping depth (m)"
         '
         'pump_depth_nad
         '

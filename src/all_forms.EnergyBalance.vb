@@ -7,15 +7,15 @@ Partial Public Class all_forms
 
 #Region "Procedures"
     Private Sub energy_calc()
-        Dim e_input_tot(20), e_output_tot(20), e_attach_sprinkler As Single
-        Dim e_output_pivot, eff_motor As Single
+        Dim e_input_tot(20), e_output_tot(20), ei_irrig As Single
+        Dim h_op_irrig, eff_motor As Single
         Dim cw As Single
         Dim eff_pump, pump_depth As Single
         Dim i_crop, n_rot As Integer
-        Dim sum_plant_dens_bur As Integer
+        Dim sum_n_rot As Integer
         Dim e_input(20) As Single
         Dim r_field(20) As Single
-        Dim repl_temp As Single
+        Dim e_input_per_yield As Single
         Dim row() As String
         Dim rowa() As String
         Dim name_average As String = vs(89)
@@ -44,28 +44,28 @@ Partial Public Class all_forms
 
             ' Index 3 adds no head term. Index 1, and any index not listed, falls back to the
             ' sprinkler constants.
-            If irrig_type_num.SelectedIndex = 3 Then
-                e_attach_sprinkler = ei_surface
-                e_output_pivot = 0
-            ElseIf irrig_type_num.SelectedIndex = 2 Then
-                e_output_pivot = h_op_pivot
-                e_attach_sprinkler = ei_pivot
-            ElseIf irrig_type_num.SelectedIndex = 0 Then
-                e_output_pivot = h_op_drip
-                e_attach_sprinkler = ei_drip
+            If irrig_type_clb.SelectedIndex = 3 Then
+                ei_irrig = ei_surface
+                h_op_irrig = 0
+            ElseIf irrig_type_clb.SelectedIndex = 2 Then
+                h_op_irrig = h_op_pivot
+                ei_irrig = ei_pivot
+            ElseIf irrig_type_clb.SelectedIndex = 0 Then
+                h_op_irrig = h_op_drip
+                ei_irrig = ei_drip
             Else
-                e_output_pivot = h_op_sprinkler
-                e_attach_sprinkler = ei_sprinkler
+                h_op_irrig = h_op_sprinkler
+                ei_irrig = ei_sprinkler
             End If
 
         End If
 
-        sum_plant_dens_bur = 0
+        sum_n_rot = 0
         ' Button1_Click starts column 1 at "1" for every added crop, so by default the average is
         ' a plain mean.
         For i_crop = 1 To n_rotation
             n_rot = Crop_info.Item(1, i_crop - 1).Value
-            sum_plant_dens_bur = sum_plant_dens_bur + n_rot
+            sum_n_rot = sum_n_rot + n_rot
         Next
         ' results.txt in the current directory is overwritten on every run. Using closes it even
         ' when a conversion below throws.
@@ -103,7 +103,7 @@ Partial Public Class all_forms
                     ' Example: a water value of 5000, motor and pump efficiencies of 0.9 and 0.7,
                     ' depth 50 and head term 20 give 0.00981*5000/0.63*(50 + 24), about 5761. The
                     ' fixed attachment term and the desalination term are then added.
-                    e_input(i_crop) = 0.00981 * r_field(i_crop) / (eff_motor * eff_pump) * (pump_depth + 1.2 * e_output_pivot) + e_attach_sprinkler + E_ind_var_irrig
+                    e_input(i_crop) = 0.00981 * r_field(i_crop) / (eff_motor * eff_pump) * (pump_depth + 1.2 * h_op_irrig) + ei_irrig + E_ind_var_irrig
                 Else
                     e_input(i_crop) = 0
                 End If
@@ -144,7 +144,7 @@ Partial Public Class all_forms
                 ' value.
                 e_efficiency = e_output_tot(i_crop) / e_input_tot(i_crop)
                 ' Input energy per unit of yield, which needs a nonzero y.
-                repl_temp = e_input_tot(i_crop) / y(i_crop)
+                e_input_per_yield = e_input_tot(i_crop) / y(i_crop)
 
                 row = {name_cropb(i_crop),
                        Str(Round(e_transport(i_crop))),
@@ -155,7 +155,7 @@ Partial Public Class all_forms
                        Str(Round(e_export_res(i_crop))),
                        Str(Round(e_input_tot(i_crop))),
                        Str(Round(e_output_tot(i_crop))),
-                       Str(Round(e_efficiency, 1)), Str(Round(repl_temp, 1))}
+                       Str(Round(e_efficiency, 1)), Str(Round(e_input_per_yield, 1))}
 
 
                 result3_dgv.Rows.Add(row)
@@ -201,25 +201,25 @@ Partial Public Class all_forms
                 ' its Crop_info column 1 value divided by the sum of those values. Example:
                 ' weights 1 and 3 with fertilizer energy 4000 and 8000 give 4000*1/4 + 8000*3/4 =
                 ' 7000.
-                e_fertilizer(n_rotation + 1) = e_fertilizer(n_rotation + 1) + e_fertilizer(i_crop) * n_rot / sum_plant_dens_bur
-                e_pesticide(n_rotation + 1) = e_pesticide(n_rotation + 1) + e_pesticide(i_crop) * n_rot / sum_plant_dens_bur
-                e_input(n_rotation + 1) = e_input(n_rotation + 1) + e_input(i_crop) * n_rot / sum_plant_dens_bur
-                e_fertilizer_ap(n_rotation + 1) = e_fertilizer_ap(n_rotation + 1) + e_fertilizer_ap(i_crop) * n_rot / sum_plant_dens_bur
-                e_planting(n_rotation + 1) = e_planting(n_rotation + 1) + e_planting(i_crop) * n_rot / sum_plant_dens_bur
-                e_tillage(n_rotation + 1) = e_tillage(n_rotation + 1) + e_tillage(i_crop) * n_rot / sum_plant_dens_bur
-                e_harvest(n_rotation + 1) = e_harvest(n_rotation + 1) + e_harvest(i_crop) * n_rot / sum_plant_dens_bur
-                e_pesticide_ap(n_rotation + 1) = e_pesticide_ap(n_rotation + 1) + e_pesticide_ap(i_crop) * n_rot / sum_plant_dens_bur
-                e_drying(n_rotation + 1) = e_drying(n_rotation + 1) + e_drying(i_crop) * n_rot / sum_plant_dens_bur
-                e_transport(n_rotation + 1) = e_transport(n_rotation + 1) + e_transport(i_crop) * n_rot / sum_plant_dens_bur
-                e_transport_labor(n_rotation + 1) = e_transport_labor(n_rotation + 1) + e_transport_labor(i_crop) * n_rot / sum_plant_dens_bur
-                e_transport_input(n_rotation + 1) = e_transport_input(n_rotation + 1) + e_transport_input(i_crop) * n_rot / sum_plant_dens_bur
-                e_export_yield(n_rotation + 1) = e_export_yield(n_rotation + 1) + e_export_yield(i_crop) * n_rot / sum_plant_dens_bur
-                e_export_res(n_rotation + 1) = e_export_res(n_rotation + 1) + e_export_res(i_crop) * n_rot / sum_plant_dens_bur
-                e_output_tot(n_rotation + 1) = e_output_tot(n_rotation + 1) + e_output_tot(i_crop) * n_rot / sum_plant_dens_bur
+                e_fertilizer(n_rotation + 1) = e_fertilizer(n_rotation + 1) + e_fertilizer(i_crop) * n_rot / sum_n_rot
+                e_pesticide(n_rotation + 1) = e_pesticide(n_rotation + 1) + e_pesticide(i_crop) * n_rot / sum_n_rot
+                e_input(n_rotation + 1) = e_input(n_rotation + 1) + e_input(i_crop) * n_rot / sum_n_rot
+                e_fertilizer_ap(n_rotation + 1) = e_fertilizer_ap(n_rotation + 1) + e_fertilizer_ap(i_crop) * n_rot / sum_n_rot
+                e_planting(n_rotation + 1) = e_planting(n_rotation + 1) + e_planting(i_crop) * n_rot / sum_n_rot
+                e_tillage(n_rotation + 1) = e_tillage(n_rotation + 1) + e_tillage(i_crop) * n_rot / sum_n_rot
+                e_harvest(n_rotation + 1) = e_harvest(n_rotation + 1) + e_harvest(i_crop) * n_rot / sum_n_rot
+                e_pesticide_ap(n_rotation + 1) = e_pesticide_ap(n_rotation + 1) + e_pesticide_ap(i_crop) * n_rot / sum_n_rot
+                e_drying(n_rotation + 1) = e_drying(n_rotation + 1) + e_drying(i_crop) * n_rot / sum_n_rot
+                e_transport(n_rotation + 1) = e_transport(n_rotation + 1) + e_transport(i_crop) * n_rot / sum_n_rot
+                e_transport_labor(n_rotation + 1) = e_transport_labor(n_rotation + 1) + e_transport_labor(i_crop) * n_rot / sum_n_rot
+                e_transport_input(n_rotation + 1) = e_transport_input(n_rotation + 1) + e_transport_input(i_crop) * n_rot / sum_n_rot
+                e_export_yield(n_rotation + 1) = e_export_yield(n_rotation + 1) + e_export_yield(i_crop) * n_rot / sum_n_rot
+                e_export_res(n_rotation + 1) = e_export_res(n_rotation + 1) + e_export_res(i_crop) * n_rot / sum_n_rot
+                e_output_tot(n_rotation + 1) = e_output_tot(n_rotation + 1) + e_output_tot(i_crop) * n_rot / sum_n_rot
 
-                e_input_tot(n_rotation + 1) = e_input_tot(n_rotation + 1) + e_input_tot(i_crop) * n_rot / sum_plant_dens_bur
-                e_labor(n_rotation + 1) = e_labor(n_rotation + 1) + e_labor(i_crop) * n_rot / sum_plant_dens_bur
-                e_seed(n_rotation + 1) = e_seed(n_rotation + 1) + e_seed(i_crop) * n_rot / sum_plant_dens_bur
+                e_input_tot(n_rotation + 1) = e_input_tot(n_rotation + 1) + e_input_tot(i_crop) * n_rot / sum_n_rot
+                e_labor(n_rotation + 1) = e_labor(n_rotation + 1) + e_labor(i_crop) * n_rot / sum_n_rot
+                e_seed(n_rotation + 1) = e_seed(n_rotation + 1) + e_seed(i_crop) * n_rot / sum_n_rot
 
             Next
             With Me
@@ -329,16 +329,16 @@ Partial Public Class all_forms
     Private Sub Crop_info_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles Crop_info.CellContentClick
     End Sub
 
-    Private Sub irrig_type_num_SelectedIndexChanged(sender As Object, e As EventArgs) Handles irrig_type_num.SelectedIndexChanged
+    Private Sub irrig_type_clb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles irrig_type_clb.SelectedIndexChanged
         Dim j As Integer
-        Dim sel_index As Integer = irrig_type_num.SelectedIndex
+        Dim sel_index As Integer = irrig_type_clb.SelectedIndex
         ' Unchecking the other items keeps exactly one item checked. SetItemChecked does not
         ' change SelectedIndex, so this handler does not run again.
-        For j = 0 To irrig_type_num.Items.Count - 1
+        For j = 0 To irrig_type_clb.Items.Count - 1
             If j <> sel_index Then
-                irrig_type_num.SetItemChecked(j, False)
+                irrig_type_clb.SetItemChecked(j, False)
             Else
-                irrig_type_num.SetItemChecked(sel_index, True)
+                irrig_type_clb.SetItemChecked(sel_index, True)
             End If
         Next
         ' Any change of irrigation type turns irrigation on and resets desalination to index 0,

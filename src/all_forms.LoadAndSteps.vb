@@ -151,10 +151,10 @@ Partial Public Class all_forms
         soil_type_clb.Items(4) = vs(5) '"Loam/clay loam"
         soil_type_clb.Items(5) = vs(6) '"Clay"
 
-        irrig_type_num.Items(0) = vs(60) '"Drip"
-        irrig_type_num.Items(1) = vs(61) '"Pivot"
-        irrig_type_num.Items(2) = vs(62) '"Sprinkler"
-        irrig_type_num.Items(3) = vs(63) '"Surface"
+        irrig_type_clb.Items(0) = vs(60) '"Drip"
+        irrig_type_clb.Items(1) = vs(61) '"Pivot"
+        irrig_type_clb.Items(2) = vs(62) '"Sprinkler"
+        irrig_type_clb.Items(3) = vs(63) '"Surface"
 
         desal_clb.Items(0) = vs(64) '"Greek islands (e.g. Crete)"
         desal_clb.Items(1) = vs(65) '"Cyprus"
@@ -167,7 +167,7 @@ Partial Public Class all_forms
         Label4.Text = vs(79) '"Soil texture"
         Label3.Text = vs(76) '"Nº of iterations "
         irrig_cb.Text = vs(59) '"Irrigation"
-        depth_nad.Text = vs(77) '"Maximum depth (m)"
+        pump_depth_label.Text = vs(77) '"Maximum depth (m)"
         Label2.Text = vs(78) '"Groundwater depth (m)"
 
         'tooltips
@@ -486,7 +486,7 @@ Partial Public Class all_forms
         Me.TabPage4.Show()
 
         For i = 1 To n_rotation
-            Dim n_fert As Integer
+            Dim yield_rounded As Integer
             Dim n_fertb As String
             Dim p_fertb As String
             Dim k_fertb As String
@@ -494,7 +494,7 @@ Partial Public Class all_forms
 
             ' Holds yb(i) rounded to a whole number. Math.Round rounds halves to even: 2.5 gives
             ' 2, 3.5 gives 4.
-            n_fert = Str(Math.Round(yb(i)))
+            yield_rounded = Str(Math.Round(yb(i)))
             n_fertb = Str(Math.Round(n_export(i)))
 
             ' This is an exact, case-sensitive match on the type text. For these two types the N
@@ -510,7 +510,7 @@ Partial Public Class all_forms
             time_eff = Math.Round(labor_time(i) + additional_labor(i))
 
             'add data to datagridview
-            Dim row As String() = New String() {name_cropb(i), n_fert, n_fertb, p_fertb, k_fertb, cero, cero, seed(i), e_seed_matb(i), time_eff, e_labor_hour, Math.Round(transport_in(i))}
+            Dim row As String() = New String() {name_cropb(i), yield_rounded, n_fertb, p_fertb, k_fertb, cero, cero, seed(i), e_seed_matb(i), time_eff, e_labor_hour, Math.Round(transport_in(i))}
 
             materials_dgv.Rows.Add(row)
             ' These inputs are cleared on every pass. The rows use the values vuelta already

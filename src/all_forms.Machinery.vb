@@ -11,9 +11,8 @@ Partial Public Class all_forms
 
     Public Sub calculate_draft()
         Dim i_tool, k, R1 As Integer
-        Dim stdr As Double
-        Dim W2, v, xa, xb, xc, ddisturb As Single
-        Dim regime_rel_rural, dist_m As Single
+        Dim W2, v, xa, xb, xc, tractive_eff As Single
+        Dim f_soil, dist_m As Single
         ' Grid row i - 1 is stored under index i, and the last grid row is never read.
         For i = 1 To (tillage_info.Rows.Count - 1)
             ' If no name matches, i_tool keeps the previous row's value, or 0 on the first
@@ -29,7 +28,7 @@ Partial Public Class all_forms
             xb = b_par(i_tool)
             xc = c_par(i_tool)
             v = speed(i_tool)
-            ddisturb = txe(disturbed(i_tool) + 1)
+            tractive_eff = txe(disturbed(i_tool) + 1)
             R1 = Val(tillage_info.Rows(i - 1).Cells(1).Value)
             W2 = tillage_info.Rows(i - 1).Cells(2).Value.ToString
             If tillage_info.Rows(i - 1).Cells(3).Value.ToString = "NR" Then
@@ -42,10 +41,9 @@ Partial Public Class all_forms
             If dist_m = 0 Then dist_m = 100.0
             ' Soil types pair up on one f_till column: (8 - i_soil_type) / 2 is floored, so
             ' types 1 and 2 both read column 3, and type 7 reads column 0.
-            stdr = (7 - i_soil_type + 1) / 2
-            k = Int(stdr)
-            regime_rel_rural = f_till(i_tool, k)
-            draft(i_crop, i) = (W2 * regime_rel_rural * (xa + xb * v + xc * v ^ 2)) / dist_m / ddisturb * ratio_e_fuel_e_used / 0.83 * R1
+            k = Int((7 - i_soil_type + 1) / 2)
+            f_soil = f_till(i_tool, k)
+            draft(i_crop, i) = (W2 * f_soil * (xa + xb * v + xc * v ^ 2)) / dist_m / tractive_eff * ratio_e_fuel_e_used / 0.83 * R1
             w = width_t(i_tool)
             ' Example: w = 3 and v = 6 give MFC = 1.8. If the width or speed is zero, MFC is
             ' 0, and the Single divisions by MFC give infinity.

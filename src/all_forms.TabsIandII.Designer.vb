@@ -34,8 +34,8 @@ Partial Class all_forms
     Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
     Friend WithEvents irrig_cb As System.Windows.Forms.CheckBox
     Friend WithEvents Crop_info As System.Windows.Forms.DataGridView
-    Friend WithEvents irrig_type_num As System.Windows.Forms.CheckedListBox
-    Friend WithEvents depth_nad As System.Windows.Forms.Label
+    Friend WithEvents irrig_type_clb As System.Windows.Forms.CheckedListBox
+    Friend WithEvents pump_depth_label As System.Windows.Forms.Label
     Friend WithEvents pump_depth_nad As System.Windows.Forms.NumericUpDown
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -85,7 +85,7 @@ Public Class BalanceTests
             TabI(f)
             ToMaterials(f)
             f.irrig_cb.Checked = type >= 0
-            If type >= 0 Then f.irrig_type_num.SelectedIndex = type
+            If type >= 0 Then f.irrig_type_clb.SelectedIndex = type
             f.desal_clb.SelectedIndex = desalination
             f.motor_clb.SelectedIndex = motor
             ToResults(f, 4000)

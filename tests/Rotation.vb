@@ -28,7 +28,7 @@ Module Rotation
         f.soil_type_clb.SelectedIndex = 5
         f.tractor_clb.SelectedIndex = 2
         f.fuel_clb.SelectedIndex = 1
-        f.irrig_type_num.SelectedIndex = 0
+        f.irrig_type_clb.SelectedIndex = 0
         f.desal_clb.SelectedIndex = 1
         f.motor_clb.SelectedIndex = 0
         f.pump_depth_nad.Value = 50

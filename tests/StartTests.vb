@@ -8,7 +8,7 @@ Public Class StartTests
             Assert.Equal("Medicago sativa", f.ListBox9.Items(0))
             Assert.Equal("Energy balance of agriculture  I", f.Label1.Text)
             Assert.Equal("Results", f.TabPage5.Text)
-            Assert.Equal("Pivot", f.irrig_type_num.Items(2))
+            Assert.Equal("Pivot", f.irrig_type_clb.Items(2))
         End Using
     End Sub
 

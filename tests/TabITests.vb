@@ -14,7 +14,7 @@ Public Class TabITests
     <Fact>
     Public Sub Each_choice_list_keeps_only_the_last_picked_item_checked()
         Using f = Opened()
-            For Each list In {f.soil_type_clb, f.tractor_clb, f.fuel_clb, f.irrig_type_num, f.motor_clb, f.desal_clb}
+            For Each list In {f.soil_type_clb, f.tractor_clb, f.fuel_clb, f.irrig_type_clb, f.motor_clb, f.desal_clb}
                 list.SelectedIndex = 0
                 list.SelectedIndex = 1
                 Assert.Equal(1, Assert.Single(list.CheckedIndices.Cast(Of Integer)))
@@ -27,7 +27,7 @@ Public Class TabITests
     Public Sub Picking_an_irrigation_type_turns_irrigation_on_and_resets_desalination()
         Using f = Opened()
             f.desal_clb.SelectedIndex = 2
-            f.irrig_type_num.SelectedIndex = 3
+            f.irrig_type_clb.SelectedIndex = 3
             Assert.True(f.irrig_cb.Checked)
             Assert.Equal(0, f.desal_clb.SelectedIndex)
         End Using
