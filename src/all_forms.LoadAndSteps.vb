@@ -351,7 +351,7 @@ Partial Public Class all_forms
         For i = 1 To n_ops_h
 
             Dim Parts() As String = data_op(i).Split(",")
-            name_op(i) = Trim(names_op(i)) 'change
+            name_op(i) = Trim(names_op(i))
             a_op(i) = Val(Parts(1))
             b_op(i) = Val(Parts(2))
             c_op(i) = Val(Parts(3))
@@ -380,7 +380,7 @@ Partial Public Class all_forms
             ' then pesticide. With 5 rotary and 3 fertilizer rows, fertilizer row 1 goes to slot 6
             ' and pesticide row 1 to slot 9. control2 fills its list boxes from these same ranges.
             i = n_ops_h + k
-            name_op(i) = Trim(Parts(0)) 'change
+            name_op(i) = Trim(Parts(0))
             ' This overwrites the name taken from Parts(0), so the names resource decides what is
             ' listed.
             name_op(i) = Trim(op_f_names(k))

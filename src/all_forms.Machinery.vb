@@ -3,12 +3,6 @@ Imports System.IO
 Partial Public Class all_forms
     Inherits System.Windows.Forms.Form
 
-#Region " Parameters "
-
-    'Variables
-
-#End Region
-
     Public Sub calculate_draft()
         Dim i_tool, k, R1 As Integer
         Dim W2, v, xa, xb, xc, tractive_eff As Single
